@@ -6,7 +6,7 @@
 Public Class GalleryForm
     ''' <summary>
     ''' Index of the figure the next flash shows. It starts at 0, so the first click shows index 1.
-    ''' Clicks give 1, 2, … 21, then 0, and the cycle repeats.
+    ''' Clicks give 1, 2, … 22, then 0, and the cycle repeats.
     ''' </summary>
     Dim count As Integer = 0
     ''' <summary>
@@ -74,12 +74,12 @@ Public Class GalleryForm
         ' A Windows Forms timer ticks on the UI thread, so no tick can run before this handler
         ' returns. The first tick therefore sees the count updated below.
         Timer1.Enabled = True
-        ' Together with the next check, this keeps count within 0..21. From 21 the increment gives
-        ' 22, which the next check turns into 0.
-        If count < 22 Then
+        ' Together with the next check, this keeps count within 0..22. From 22 the increment gives
+        ' 23, which the next check turns into 0.
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -120,10 +120,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -164,10 +164,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -208,10 +208,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -252,10 +252,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -296,10 +296,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -348,10 +348,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -363,7 +363,7 @@ Public Class GalleryForm
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If ci = True Then
             ' count must be a valid index into ImageList1. The click handlers keep it between 0
-            ' and 21.
+            ' and 22.
             PictureBox1.Image = ImageList1.Images.Item(count)
             ci = False
         Else
@@ -434,10 +434,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub
@@ -478,10 +478,10 @@ Public Class GalleryForm
         End If
 
         Timer1.Enabled = True
-        If count < 22 Then
+        If count < 23 Then
             count = count + 1
         End If
-        If count >= 22 Then
+        If count >= 23 Then
             count = 0
         End If
     End Sub

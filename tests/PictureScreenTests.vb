@@ -41,6 +41,28 @@ Public Class PictureScreenTests
     End Sub
 
     <Fact>
+    Public Sub MandalaGoesRoundAll23FiguresWithTheChosenQuartersMasked()
+        Using main As New MainForm
+            main.Show()
+            Dim f As GalleryForm = OpenScreen(main, main.Button13)
+            Assert.Equal(23, f.ImageList1.Images.Count)
+            NumberFigures(f.ImageList1, 23)
+            f.Timer1.Interval = 100
+            f.ComboBox1.SelectedItem = "二分之一图像"
+            Dim shown As New List(Of Integer)
+            For i As Integer = 1 To 23
+                Click(f.Label5)
+                Assert.True(Pump(Function() f.PictureBox1.Image IsNot Nothing))
+                shown.Add(FigureShown(f.PictureBox1))
+                Assert.True(Pump(Function() Not f.Timer1.Enabled))
+            Next
+            Assert.Equal(Enumerable.Range(1, 22).Concat({0}), shown)
+            Assert.False(f.QuadrantLabel1.Visible Or f.QuadrantLabel2.Visible)
+            Assert.True(f.QuadrantLabel3.Visible And f.QuadrantLabel4.Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ComplexFiguresFlashTheNextFigureAndGoRound()
         Using main As New MainForm
             main.Show()
