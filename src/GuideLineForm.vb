@@ -21,11 +21,7 @@ Public Class GuideLineForm
     End Sub
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        If ComboBox1.SelectedItem = "" Then
-            Timer1.Interval = 2000
-        Else
-            Timer1.Interval = ComboBox1.SelectedItem * 1000
-        End If
+        Timer1.Interval = Interval(ComboBox1.SelectedItem, 2000)
         Timer1.Enabled = True
     End Sub
 

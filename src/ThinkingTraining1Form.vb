@@ -9,11 +9,7 @@ Public Class ThinkingTraining1Form
     End Property
 
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
-        If ComboBox1.SelectedItem = "" Then
-            Timer1.Interval = 800
-        Else
-            Timer1.Interval = ComboBox1.SelectedItem * 1000
-        End If
+        Timer1.Interval = Interval(ComboBox1.SelectedItem, 800)
         Timer1.Enabled = True
     End Sub
 

@@ -14,11 +14,7 @@ Public Class ThinkingTraining3Form
             MsgBox("请选择每组字数")
             Exit Sub
         End If
-        If ComboBox2.SelectedItem = "" Then
-            Timer1.Interval = 800
-        Else
-            Timer1.Interval = ComboBox2.SelectedItem * 1000
-        End If
+        Timer1.Interval = Interval(ComboBox2.SelectedItem, 800)
         Timer1.Enabled = True
     End Sub
 

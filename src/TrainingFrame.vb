@@ -112,6 +112,18 @@ Public MustInherit Class TrainingFrame
     End Function
 
     ''' <summary>
+    ''' The timer interval a choice of seconds sets, as TrainingForm's ComboBox2 does; with nothing
+    ''' chosen, the given default.
+    ''' </summary>
+    Protected Function Interval(ByVal seconds As Object, ByVal otherwise As Integer) As Integer
+        If seconds = "" Then
+            Interval = otherwise
+        Else
+            Interval = seconds * 1000
+        End If
+    End Function
+
+    ''' <summary>
     ''' n characters drawn at random from danzi.txt; as in TrainingForm, the file's last character
     ''' (its line break) is never drawn.
     ''' </summary>
