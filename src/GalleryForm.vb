@@ -11,7 +11,7 @@ Public Class GalleryForm
     Dim count As Integer = 0
     ''' <summary>
     ''' True means the next tick shows the figure. False means it clears the figure. It is back to
-    ''' True whenever a flash ends, so each click starts with the figure appearing.
+    ''' True whenever a flash ends and on each click, so each click starts with the figure appearing.
     ''' </summary>
     Dim ci As Boolean = True
     Private Sub GalleryForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -72,7 +72,10 @@ Public Class GalleryForm
         End If
 
         ' A Windows Forms timer ticks on the UI thread, so no tick can run before this handler
-        ' returns. The first tick therefore sees the count updated below.
+        ' returns. The first tick therefore sees the count updated below. A click while a figure
+        ' still shows starts the timer again, so that its first tick shows the new figure.
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         ' Together with the next check, this keeps count within 0..22. From 22 the increment gives
         ' 23, which the next check turns into 0.
@@ -119,6 +122,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -163,6 +168,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -207,6 +214,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -251,6 +260,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -295,6 +306,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -347,6 +360,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -433,6 +448,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1
@@ -477,6 +494,8 @@ Public Class GalleryForm
             QuadrantLabel4.Visible = False
         End If
 
+        ci = True
+        Timer1.Enabled = False
         Timer1.Enabled = True
         If count < 23 Then
             count = count + 1

@@ -19,7 +19,9 @@ Public Class Screenbody
             Dim Bitmap1 As Image = New Bitmap(Me.Width, Me.Height)
             Dim Graphics1 As Graphics = Graphics.FromImage(Bitmap1)
             Graphics1.CopyFromScreen(0, 0, 0, 0, Screen.AllScreens(0).Bounds.Size)
+            Graphics1.Dispose()
             Bitmap1.Save(SaveFileDialog1.FileName, Imaging.ImageFormat.Jpeg)
+            Bitmap1.Dispose()
             Me.Close()
         Else
             Button1.Visible = True

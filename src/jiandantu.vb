@@ -100,6 +100,7 @@ Public Class jiandantu
         Dim bimg As New System.Drawing.Bitmap(tulujing)
 
         g.DrawImage(bimg, New Point(0, 0))
+        bimg.Dispose()
         gp.Dispose()
         g.Dispose()
         ' Sleep blocks the UI thread, so no repaint clears the drawing; it stays visible for 500
@@ -178,6 +179,7 @@ Public Class jiandantu
         Dim bimg As New System.Drawing.Bitmap(tulujing)
 
         g.DrawImage(bimg, New Point(0, 0))
+        bimg.Dispose()
         gp.Dispose()
         g.Dispose()
         System.Threading.Thread.Sleep(500)
@@ -252,6 +254,7 @@ Public Class jiandantu
         Dim bimg As New System.Drawing.Bitmap(tulujing)
 
         g.DrawImage(bimg, New Point(0, 0))
+        bimg.Dispose()
         gp.Dispose()
         g.Dispose()
         System.Threading.Thread.Sleep(500)
@@ -325,6 +328,7 @@ Public Class jiandantu
         Dim bimg As New System.Drawing.Bitmap(tulujing)
 
         g.DrawImage(bimg, New Point(0, 0))
+        bimg.Dispose()
         gp.Dispose()
         g.Dispose()
         System.Threading.Thread.Sleep(500)
@@ -397,6 +401,7 @@ Public Class jiandantu
         Dim bimg As New System.Drawing.Bitmap(tulujing)
 
         g.DrawImage(bimg, New Point(0, 0))
+        bimg.Dispose()
         gp.Dispose()
         g.Dispose()
         System.Threading.Thread.Sleep(500)

@@ -57,6 +57,11 @@ Public Class PictureScreenTests
                 Assert.True(Pump(Function() Not f.Timer1.Enabled))
             Next
             Assert.Equal(Enumerable.Range(1, 22).Concat({0}), shown)
+            ' A click while a figure still shows flashes the next figure.
+            Click(f.Label6)
+            Assert.True(Pump(Function() f.PictureBox1.Image IsNot Nothing))
+            Click(f.Label2)
+            Assert.True(Pump(Function() f.PictureBox1.Image IsNot Nothing AndAlso FigureShown(f.PictureBox1) = 2))
             Assert.False(f.QuadrantLabel1.Visible Or f.QuadrantLabel2.Visible)
             Assert.True(f.QuadrantLabel3.Visible And f.QuadrantLabel4.Visible)
         End Using
