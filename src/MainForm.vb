@@ -375,13 +375,13 @@ Public Class MainForm
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Try
-            Dim dLabel As String = "http://www.mindtrain.example/shengji.txt"
-            Dim wReq As System.Net.WebRequest = System.Net.WebRequest.Create(Trim(dLabel))
+            Dim url As String = "http://www.mindtrain.example/shengji.txt"
+            Dim wReq As System.Net.WebRequest = System.Net.WebRequest.Create(Trim(url))
             Dim wResp As System.Net.WebResponse = wReq.GetResponse()
             Dim reader As System.IO.StreamReader = New System.IO.StreamReader(wResp.GetResponseStream(), System.Text.Encoding.Default)
-            Dim richEditControl2 As String = reader.ReadToEnd
+            Dim version As String = reader.ReadToEnd
             reader.Close()
-            If richEditControl2 = "1.0" Then
+            If version = "1.0" Then
                 MsgBox("您目前使用的软件是最新版，没有可用升级。谢谢使用")
 
             Else

@@ -89,10 +89,10 @@ Public Class TrainingForm
             xx = r.Next(21, 759)
             yy = r.Next(34, 644)
             zz = r.Next(0, chang - 1)
-            Dim aaa As Point
-            aaa.X = xx
-            aaa.Y = yy
-            Label7.Location = aaa
+            Dim pt As Point
+            pt.X = xx
+            pt.Y = yy
+            Label7.Location = pt
             Label7.Text = strr(zz)
         End If
     End Sub
