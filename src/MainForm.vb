@@ -364,7 +364,6 @@ Public Class MainForm
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Dim app As String = Application.StartupPath
         Dim uri As String = "http://www.mindtrain.example/xiaoshou.aspx"
         WebBrowser1.ScrollBarsEnabled = True
         WebBrowser1.Navigate(uri)
@@ -402,7 +401,6 @@ Public Class MainForm
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim app As String = Application.StartupPath
         Dim uri As String = "http://forum.mindtrain.example/thread.php?fid-2273056.html"
         WebBrowser1.ScrollBarsEnabled = True
         WebBrowser1.Navigate(uri)

@@ -11,8 +11,6 @@ Public Class Screenbody
         ' cancel branch shows them again.
         Button1.Visible = False
         Button2.Visible = False
-        Dim scale As Object = Screen.PrimaryScreen.WorkingArea.Size.Width / 1024
-        Dim meform As New MainForm()
         If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The bitmap takes the form's size, which Load maximizes to cover the screen. Any
             ' screen area beyond the bitmap is cut off.
